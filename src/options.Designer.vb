@@ -1,0 +1,83 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class options
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.op2 = New System.Windows.Forms.CheckBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.op1 = New System.Windows.Forms.CheckBox()
+        Me.SuspendLayout()
+        '
+        'op2
+        '
+        Me.op2.AutoSize = True
+        Me.op2.Checked = My.MySettings.Default.keeptop
+        Me.op2.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.op2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "keeptop", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.op2.Location = New System.Drawing.Point(1, 24)
+        Me.op2.Name = "op2"
+        Me.op2.Size = New System.Drawing.Size(84, 17)
+        Me.op2.TabIndex = 5
+        Me.op2.Text = "Keep on top"
+        Me.op2.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(39, 47)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(75, 23)
+        Me.Button1.TabIndex = 3
+        Me.Button1.Text = "Close"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'op1
+        '
+        Me.op1.AutoSize = True
+        Me.op1.Checked = My.MySettings.Default.hidenews
+        Me.op1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "hidenews", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.op1.Location = New System.Drawing.Point(1, 1)
+        Me.op1.Name = "op1"
+        Me.op1.Size = New System.Drawing.Size(133, 17)
+        Me.op1.TabIndex = 4
+        Me.op1.Text = "Hide News on Start-up"
+        Me.op1.UseVisualStyleBackColor = True
+        '
+        'options
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(149, 74)
+        Me.Controls.Add(Me.op2)
+        Me.Controls.Add(Me.op1)
+        Me.Controls.Add(Me.Button1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "options"
+        Me.Text = "Options"
+        Me.TopMost = True
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents op2 As System.Windows.Forms.CheckBox
+    Friend WithEvents op1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+End Class
