@@ -56,27 +56,6 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Process.Start("http://www.beaconwave.example")
-
-
-    End Sub
-
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Process.Start("http://www.beaconwave.example/forums")
-
-    End Sub
-
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Process.Start("http://beaconwave.example/radio_files/playlist2.php")
-
-    End Sub
-
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Process.Start("http://beaconwave.example/forums/")
-
-    End Sub
-
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Starts collapsed: the same Min rule turns the designer's 96 into 20.
         Me.Height = Math.Min(Me.Height + 20, 20)
