@@ -31,7 +31,6 @@ Partial Class options
         '
         Me.op2.AutoSize = True
         Me.op2.Checked = My.MySettings.Default.keeptop
-        Me.op2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.op2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "keeptop", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.op2.Location = New System.Drawing.Point(1, 24)
         Me.op2.Name = "op2"
