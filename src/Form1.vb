@@ -62,17 +62,17 @@ Public Class Form1
         Timer1.Enabled = True
         Timer1.Interval = 1000
         cfrnews.Show()
-        ' op2 sets always-on-top, and op1 hides the news window shown just above.
-        If options.op2.Checked = True Then
+        ' keeptop sets always-on-top, and hidenews hides the news window shown just above.
+        If options.keeptop.Checked = True Then
             Me.TopMost = True
         End If
-        If options.op2.Checked = False Then
+        If options.keeptop.Checked = False Then
             Me.TopMost = False
         End If
-        If options.op1.Checked = True Then
+        If options.hidenews.Checked = True Then
             cfrnews.Hide()
         End If
-        If options.op1.Checked = False Then
+        If options.hidenews.Checked = False Then
             cfrnews.Show()
         End If
     End Sub

@@ -22,22 +22,22 @@ Partial Class options
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.op2 = New System.Windows.Forms.CheckBox()
+        Me.keeptop = New System.Windows.Forms.CheckBox()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.op1 = New System.Windows.Forms.CheckBox()
+        Me.hidenews = New System.Windows.Forms.CheckBox()
         Me.SuspendLayout()
         '
-        'op2
+        'keeptop
         '
-        Me.op2.AutoSize = True
-        Me.op2.Checked = My.MySettings.Default.keeptop
-        Me.op2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "keeptop", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.op2.Location = New System.Drawing.Point(1, 24)
-        Me.op2.Name = "op2"
-        Me.op2.Size = New System.Drawing.Size(84, 17)
-        Me.op2.TabIndex = 5
-        Me.op2.Text = "Keep on top"
-        Me.op2.UseVisualStyleBackColor = True
+        Me.keeptop.AutoSize = True
+        Me.keeptop.Checked = My.MySettings.Default.keeptop
+        Me.keeptop.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "keeptop", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.keeptop.Location = New System.Drawing.Point(1, 24)
+        Me.keeptop.Name = "keeptop"
+        Me.keeptop.Size = New System.Drawing.Size(84, 17)
+        Me.keeptop.TabIndex = 5
+        Me.keeptop.Text = "Keep on top"
+        Me.keeptop.UseVisualStyleBackColor = True
         '
         'Button1
         '
@@ -48,25 +48,25 @@ Partial Class options
         Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'op1
+        'hidenews
         '
-        Me.op1.AutoSize = True
-        Me.op1.Checked = My.MySettings.Default.hidenews
-        Me.op1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "hidenews", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.op1.Location = New System.Drawing.Point(1, 1)
-        Me.op1.Name = "op1"
-        Me.op1.Size = New System.Drawing.Size(133, 17)
-        Me.op1.TabIndex = 4
-        Me.op1.Text = "Hide News on Start-up"
-        Me.op1.UseVisualStyleBackColor = True
+        Me.hidenews.AutoSize = True
+        Me.hidenews.Checked = My.MySettings.Default.hidenews
+        Me.hidenews.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "hidenews", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.hidenews.Location = New System.Drawing.Point(1, 1)
+        Me.hidenews.Name = "hidenews"
+        Me.hidenews.Size = New System.Drawing.Size(133, 17)
+        Me.hidenews.TabIndex = 4
+        Me.hidenews.Text = "Hide News on Start-up"
+        Me.hidenews.UseVisualStyleBackColor = True
         '
         'options
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(149, 74)
-        Me.Controls.Add(Me.op2)
-        Me.Controls.Add(Me.op1)
+        Me.Controls.Add(Me.keeptop)
+        Me.Controls.Add(Me.hidenews)
         Me.Controls.Add(Me.Button1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "options"
@@ -76,7 +76,7 @@ Partial Class options
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents op2 As System.Windows.Forms.CheckBox
-    Friend WithEvents op1 As System.Windows.Forms.CheckBox
+    Friend WithEvents keeptop As System.Windows.Forms.CheckBox
+    Friend WithEvents hidenews As System.Windows.Forms.CheckBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

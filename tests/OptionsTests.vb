@@ -12,8 +12,8 @@ Public Class OptionsTests
     <TestCase(False)>
     Public Sub CheckBoxesShowSettings(saved As Boolean)
         Save(saved, saved)
-        Assert.AreEqual(saved, MyProject.Forms.options.op2.Checked)
-        Assert.AreEqual(saved, MyProject.Forms.options.op1.Checked)
+        Assert.AreEqual(saved, MyProject.Forms.options.keeptop.Checked)
+        Assert.AreEqual(saved, MyProject.Forms.options.hidenews.Checked)
     End Sub
 
     <TestCase(True)>
@@ -30,12 +30,12 @@ Public Class OptionsTests
         Save(False, False)
         ShowFresh()
         MyProject.Forms.options.Show()
-        MyProject.Forms.options.op2.Checked = True
-        MyProject.Forms.options.op1.Checked = True
+        MyProject.Forms.options.keeptop.Checked = True
+        MyProject.Forms.options.hidenews.Checked = True
         Assert.IsTrue(MyProject.Forms.Form1.TopMost)
         Assert.IsFalse(MyProject.Forms.cfrnews.Visible)
         Assert.IsTrue(MySettings.Default.keeptop And MySettings.Default.hidenews)
-        MyProject.Forms.options.op1.Checked = False
+        MyProject.Forms.options.hidenews.Checked = False
         Assert.IsTrue(MyProject.Forms.cfrnews.Visible)
     End Sub
 End Class
