@@ -35,7 +35,7 @@ Partial Class Form1
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Label1 = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.tgleply1 = New System.Windows.Forms.CheckBox()
+        Me.toggleplayer = New System.Windows.Forms.CheckBox()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
@@ -146,18 +146,18 @@ Partial Class Form1
         Me.PictureBox1.TabIndex = 19
         Me.PictureBox1.TabStop = False
         '
-        'tgleply1
+        'toggleplayer
         '
-        Me.tgleply1.AutoSize = True
-        Me.tgleply1.BackColor = System.Drawing.Color.Transparent
-        Me.tgleply1.ForeColor = System.Drawing.Color.White
-        Me.tgleply1.Location = New System.Drawing.Point(31, 0)
-        Me.tgleply1.Name = "tgleply1"
-        Me.tgleply1.Size = New System.Drawing.Size(91, 17)
-        Me.tgleply1.TabIndex = 17
-        Me.tgleply1.Text = "Toggle Player"
-        Me.tgleply1.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.tgleply1.UseVisualStyleBackColor = False
+        Me.toggleplayer.AutoSize = True
+        Me.toggleplayer.BackColor = System.Drawing.Color.Transparent
+        Me.toggleplayer.ForeColor = System.Drawing.Color.White
+        Me.toggleplayer.Location = New System.Drawing.Point(31, 0)
+        Me.toggleplayer.Name = "toggleplayer"
+        Me.toggleplayer.Size = New System.Drawing.Size(91, 17)
+        Me.toggleplayer.TabIndex = 17
+        Me.toggleplayer.Text = "Toggle Player"
+        Me.toggleplayer.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.toggleplayer.UseVisualStyleBackColor = False
         '
         'NotifyIcon1
         '
@@ -208,7 +208,7 @@ Partial Class Form1
         Me.Controls.Add(Me.cfrtitle)
         Me.Controls.Add(Me.WebBrowser1)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.tgleply1)
+        Me.Controls.Add(Me.toggleplayer)
         Me.Controls.Add(Me.PictureBox1)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
@@ -230,7 +230,7 @@ Partial Class Form1
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents tgleply1 As System.Windows.Forms.CheckBox
+    Friend WithEvents toggleplayer As System.Windows.Forms.CheckBox
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label

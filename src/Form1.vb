@@ -11,10 +11,10 @@ Public Class Form1
     ''' Min caps the new height, so from any non-negative height checking gives 96 and unchecking
     ''' gives 20; for example, a 20-pixel strip becomes Min(116, 96) = 96.
     ''' </summary>
-    Private Sub tgleply1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tgleply1.CheckedChanged
+    Private Sub tgleply1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles toggleplayer.CheckedChanged
 
 
-        If tgleply1.Checked Then
+        If toggleplayer.Checked Then
             Me.Height = Math.Min(Me.Height + 96, 96)
 
 
@@ -22,7 +22,7 @@ Public Class Form1
 
         End If
 
-        If tgleply1.Checked = False Then
+        If toggleplayer.Checked = False Then
             Me.Height = Math.Min(Me.Height + 20, 20)
 
         End If
