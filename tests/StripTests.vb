@@ -1,4 +1,4 @@
-' The strip window's own jobs, through Form1 as the program's start shows it.
+' What the strip window does, through Form1 as the program's start shows it.
 <TestFixture>
 Public Class StripTests
 
@@ -18,9 +18,9 @@ Public Class StripTests
     <Test>
     Public Sub TogglePlayerGrowsAndShrinks()
         Dim strip = MyProject.Forms.Form1
-        strip.tgleply1.Checked = True
+        strip.toggleplayer.Checked = True
         Assert.AreEqual(96, strip.Height)
-        strip.tgleply1.Checked = False
+        strip.toggleplayer.Checked = False
         Assert.AreEqual(20, strip.Height)
     End Sub
 
