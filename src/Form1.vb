@@ -11,7 +11,7 @@ Public Class Form1
     ''' Min caps the new height, so from any non-negative height checking gives 96 and unchecking
     ''' gives 20; for example, a 20-pixel strip becomes Min(116, 96) = 96.
     ''' </summary>
-    Private Sub tgleply1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles toggleplayer.CheckedChanged
+    Private Sub toggleplayer_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles toggleplayer.CheckedChanged
 
 
         If toggleplayer.Checked Then

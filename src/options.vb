@@ -6,7 +6,7 @@ Public Class options
         Me.Close()
     End Sub
 
-    Private Sub op2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles keeptop.CheckedChanged
+    Private Sub keeptop_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles keeptop.CheckedChanged
         If keeptop.Checked = True Then
             Form1.TopMost = True
         End If
@@ -19,7 +19,7 @@ Public Class options
     ''' This also runs during construction when the saved setting is on, because setting Checked
     ''' raises this event.
     ''' </summary>
-    Private Sub op1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hidenews.CheckedChanged
+    Private Sub hidenews_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hidenews.CheckedChanged
         If hidenews.Checked = True Then
             cfrnews.Hide()
         End If
